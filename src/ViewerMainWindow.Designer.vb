@@ -127,7 +127,7 @@ Partial Class ViewerMainWindow
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.SessionList = New System.Windows.Forms.DataGridView()
+        Me.SessionList = New SortingDataGridView()
         Me.SDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Duration = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Distance = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -1311,6 +1311,7 @@ Partial Class ViewerMainWindow
         '
         'Settings
         '
+        Me.Settings.BackColor = System.Drawing.SystemColors.Control
         Me.Settings.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Settings.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Settings.Location = New System.Drawing.Point(214, 29)

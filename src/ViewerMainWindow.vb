@@ -128,7 +128,7 @@ Public Class ViewerMainWindow
         For Each sessionFolder In DataFolders
             ' Handle Temp Backup Folder 
             If Mid(sessionFolder, sessionFolder.Length - 3) = "\tmp" Then Continue For
-            If (File.Exists(sessionFolder & "\SessionSummary.lf") Or File.Exists(sessionFolder & "\SessionSummary.fdf")) Then
+            If (File.Exists(sessionFolder & "\" & SESSION_SUMMARY_FILE) Or File.Exists(sessionFolder & "\" & FDF_SESSION_SUMMARY_FILE)) Then
                 ' Process Valid Session Data Folders
                 Call oSessionData.ReadSessionSummary(sessionFolder)
                 ' Sessions with zero duration are left out of both the list and the totals.
@@ -429,7 +429,7 @@ Public Class ViewerMainWindow
         SessionList.ClearSelection()
 
         ' Update Default Selection And Display
-        SessionList.Rows(0).Cells(0).Selected = True
+        SessionList.CurrentCell = SessionList.Rows(0).Cells(0)
         SessionList.Select()
 
         UpdateView()
@@ -498,6 +498,8 @@ Public Class ViewerMainWindow
 
                     ' Remove From Sessions
                     TotalSessions -= 1
+                    ' The folder is gone, so a selection change while the row goes must not read it.
+                    Me.SessionList.CurrentRow.Tag = Nothing
 
                     ' Removing a row while others remain changes the selection, which reloads the
                     ' display. Removing the last row leaves nothing selected, so the display is
