@@ -1,9 +1,11 @@
-Imports System.Windows.Forms.DataVisualization.Charting
-
 ' Drives the main window and the settings dialog as a person would; each test runs on one
 ' thread with the window shown under the X server.
 Public Class ViewerMainWindowTests
     Inherits SessionFolderTest
+
+    ' over an hour, and of about five minutes
+    Private Const LongSummary As String = "2026-12-05 18:00:00,3725,14000,900,1600,3,7,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,150"
+    Private Const ShortSummary As String = "2026-11-20 06:45:00,307,1200,100,130,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120"
 
     Private window As ViewerMainWindow
     Private modalTimer As Timer
@@ -57,8 +59,8 @@ Public Class ViewerMainWindowTests
     <Fact>
     Public Sub ListShowsSessionsNewestFirstWithTotals()
         WriteSession("A", ExampleSummary)
-        WriteSession("B", "2026-12-05 18:00:00,3725,14000,900,1600,3,7,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,150", withHeartRate:=False)
-        WriteSession("C", "2026-11-20 06:45:00,307,1200,100,130,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120", "fdf")
+        WriteSession("B", LongSummary, withHeartRate:=False)
+        WriteSession("C", ShortSummary, "fdf")
         WriteSession("D", "2026-12-10 06:45:00,0,0,0,0,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120")
 
         Dim w As ViewerMainWindow = Open()
@@ -77,7 +79,7 @@ Public Class ViewerMainWindowTests
     <Fact>
     Public Sub SelectingARowShowsItsFiguresAndChart()
         WriteSession("A", ExampleSummary)
-        WriteSession("B", "2026-12-05 18:00:00,3725,14000,900,1600,3,7,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,150", withHeartRate:=False)
+        WriteSession("B", LongSummary, withHeartRate:=False)
         Dim w As ViewerMainWindow = Open()
 
         w.SessionList.CurrentCell = w.SessionList.Rows(1).Cells(0)
@@ -144,8 +146,8 @@ Public Class ViewerMainWindowTests
     <Fact>
     Public Sub SortingByDurationUsesTimeValueAndShowsTopRow()
         WriteSession("A", ExampleSummary)
-        WriteSession("B", "2026-12-05 18:00:00,3725,14000,900,1600,3,7,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,150")
-        WriteSession("C", "2026-11-20 06:45:00,307,1200,100,130,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120")
+        WriteSession("B", LongSummary)
+        WriteSession("C", ShortSummary)
         WriteSession("D", "2026-11-21 06:45:00,599,2400,100,260,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120")
         Dim w As ViewerMainWindow = Open()
         w.SessionList.CurrentCell = w.SessionList.Rows(2).Cells(0)
@@ -160,7 +162,7 @@ Public Class ViewerMainWindowTests
     <Fact>
     Public Sub DeleteAsksThenRemovesTheSessionAndBlanksAfterTheLast()
         WriteSession("A", ExampleSummary)
-        WriteSession("B", "2026-12-05 18:00:00,3725,14000,900,1600,3,7,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,150")
+        WriteSession("B", LongSummary)
         Dim w As ViewerMainWindow = Open()
 
         AnswerModal(Sub(box) box.DialogResult = DialogResult.No)
