@@ -127,7 +127,7 @@ Public Class ViewerMainWindow
         TotalStrokes = 0
         For Each sessionFolder In DataFolders
             ' Handle Temp Backup Folder 
-            If Mid(sessionFolder, sessionFolder.Length - 3) = "\tmp" Then Continue For
+            If Path.GetFileName(sessionFolder) = "tmp" Then Continue For
             If (File.Exists(sessionFolder & "\" & SESSION_SUMMARY_FILE) Or File.Exists(sessionFolder & "\" & FDF_SESSION_SUMMARY_FILE)) Then
                 ' Process Valid Session Data Folders
                 Call oSessionData.ReadSessionSummary(sessionFolder)

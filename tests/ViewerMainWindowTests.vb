@@ -62,6 +62,7 @@ Public Class ViewerMainWindowTests
         WriteSession("B", LongSummary, withHeartRate:=False)
         WriteSession("C", ShortSummary, "fdf")
         WriteSession("D", "2026-12-10 06:45:00,0,0,0,0,3,4,98,140,125,20,30,26,0.5,0.9,0.6,120,350,210,110,165,120")
+        WriteSession("tmp", ExampleSummary)
 
         Dim w As ViewerMainWindow = Open()
 
