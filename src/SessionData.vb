@@ -34,9 +34,9 @@ Partial Public Class SessionData
         ' Nothing marks end of file for the calling loops.
         If ln Is Nothing Then Return Nothing
 
-        ' Split keeps empty entries, so ", " between values yields an empty field; 99 caps the
+        ' empty entries are dropped, so ", " between values counts as one delimiter; 99 caps the
         ' field count.
-        Return ln.Split(New Char() {","c, " "c, "'"c}, 99)
+        Return ln.Split(New Char() {","c, " "c, "'"c}, 99, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     ' extract stroke data from a data file fields
@@ -76,10 +76,12 @@ Partial Public Class SessionData
         End Try
 
 
-        ReadStats()
-
-        ' close data file
-        fileReader.Close()
+        Try
+            ReadStats()
+        Finally
+            ' close data file
+            fileReader.Close()
+        End Try
     End Sub
 
     ' read session data file
@@ -111,24 +113,27 @@ Partial Public Class SessionData
         fileReader.ReadLine()
 
         ' process Each data line
-        While (True)
-            ' read the next line from the data file and translate it into a string array
-            Dim dataFields() As String = ReadLine()
+        Try
+            While (True)
+                ' read the next line from the data file and translate it into a string array
+                Dim dataFields() As String = ReadLine()
 
-            ' test for end of file (ReadLine Function Returns Nothing)
+                ' test for end of file (ReadLine Function Returns Nothing)
 
-            If IsNothing(dataFields) Then Exit While
+                If IsNothing(dataFields) Then Exit While
 
-            ' if the line has the correct format, convert to a New stroke
-            If dataFields.Count >= 6 Then
-                ' Lines with fewer than six fields are skipped without notice.
-                Dim stroke As StrokeInstance = NewStroke(dataFields)
-                StrokeData.Add(stroke)
-            End If
-        End While
+                ' if the line has the correct format, convert to a New stroke
+                If dataFields.Count >= 6 Then
+                    ' Lines with fewer than six fields are skipped without notice.
+                    Dim stroke As StrokeInstance = NewStroke(dataFields)
+                    StrokeData.Add(stroke)
+                End If
+            End While
 
-        ' close the file
-        fileReader.Close()
+        Finally
+            ' close the file
+            fileReader.Close()
+        End Try
     End Sub
 
     ' read heart rate data file
@@ -171,51 +176,53 @@ Partial Public Class SessionData
         ' Read first line of file
         Dim dataFields() As String = ReadLine()
 
-        ' Process Data Until end of File
-        While (Not (dataFields Is Nothing))
+        Try
+            ' Process Data Until end of File
+            While (Not (dataFields Is Nothing))
 
-            ' if the line has the correct format, convert to a new HR instance
-            If dataFields.Length >= 2 Then
-                hr.Time = CDbl(dataFields(0))
-                hr.HR = CDbl(dataFields(1))
-                HRData.Add(hr)
+                ' if the line has the correct format, convert to a new HR instance
+                If dataFields.Length >= 2 Then
+                    hr.Time = CDbl(dataFields(0))
+                    hr.HR = CDbl(dataFields(1))
+                    HRData.Add(hr)
 
-                ' use HR value to determine new min, max
-                hrValue = hr.HR
-                ' The first valid reading seeds min and max, so the initial zeros never count as a
-                ' reading.
-                If (hrCount = 0) Then
-                    ' first time through, initialize min and max
-                    HRMin = hrValue
-                    HRMax = hrValue
+                    ' use HR value to determine new min, max
+                    hrValue = hr.HR
+                    ' The first valid reading seeds min and max, so the initial zeros never count as a
+                    ' reading.
+                    If (hrCount = 0) Then
+                        ' first time through, initialize min and max
+                        HRMin = hrValue
+                        HRMax = hrValue
+                    End If
+
+                    ' check for new min and max
+                    If (hrValue < HRMin) Then
+                        HRMin = hrValue
+                    End If
+                    If (hrValue > HRMax) Then
+                        HRMax = hrValue
+                    End If
+
+                    ' total heart rates for average
+                    hrTotal = hrTotal + hrValue
+                    hrCount = hrCount + 1
                 End If
 
-                ' check for new min and max
-                If (hrValue < HRMin) Then
-                    HRMin = hrValue
-                End If
-                If (hrValue > HRMax) Then
-                    HRMax = hrValue
-                End If
+                ' Read the next line from the data file and translate it into a string array
+                dataFields = ReadLine()
+            End While
 
-                ' total heart rates for average
-                hrTotal = hrTotal + hrValue
-                hrCount = hrCount + 1
+            ' get average HR value
+            If (hrCount > 0) Then
+                ' Guarded so an empty file leaves all three at zero. Readings 120, 130, 140 give min
+                ' 120, max 140, average 130.
+                HRAvg = hrTotal / hrCount
             End If
-
-            ' Read the next line from the data file and translate it into a string array
-            dataFields = ReadLine()
-        End While
-
-        ' get average HR value
-        If (hrCount > 0) Then
-            ' Guarded so an empty file leaves all three at zero. Readings 120, 130, 140 give min
-            ' 120, max 140, average 130.
-            HRAvg = hrTotal / hrCount
-        End If
-
-        ' close the file
-        fileReader.Close()
+        Finally
+            ' close the file
+            fileReader.Close()
+        End Try
 
 
     End Sub

@@ -218,7 +218,7 @@ Public Class ViewerMainWindow
                 'Checking the live data If the duration is greater 1 hr than how it will be 
                 'displayed on the time Axis
                 If tLabel >= 3600 Then
-                    sLabel = String.Format("{0}:{1:00}:{2:00}", Int(labelTime / 3600), Int((labelTime Mod 3600) / 60), (labelTime Mod 60))
+                    sLabel = String.Format("{0}:{1:00}:{2:00}", Int(labelTime / 3600), Int((labelTime Mod 3600) / 60), Int(labelTime Mod 60))
                 Else
                     sLabel = String.Format("{0}:{1:00}", Int(labelTime / 60), Int(labelTime Mod 60))
                 End If

@@ -21,6 +21,18 @@ Public Class SessionDataTests
         Assert.Equal(120.0, data.HRMin)
         Assert.Equal(140.0, data.HRMax)
         Assert.Equal(130.0, data.HRAvg)
+
+        ' values separated by a comma and a space read the same
+        For Each f As String In Directory.GetFiles(dir)
+            File.WriteAllText(f, File.ReadAllText(f).Replace(",", ", "))
+        Next
+        data = New SessionData
+        data.ReadFiles(dir)
+
+        Assert.Equal(New Date(2026, 12, 1, 7, 30, 0), data.SessionDate)
+        Assert.Equal(350.0, data.PowerMax)
+        Assert.Equal(1250.0, data.ActualSessionDuration)
+        Assert.Equal(130.0, data.HRAvg)
     End Sub
 
     <Fact>
