@@ -13,5 +13,5 @@ Module FileConstants
     ''' </summary>
     Public Const FDF_SESSION_SUMMARY_FILE As String = "SessionSummary.fdf"
     Public Const FDF_SESSION_DATA_FILE As String = "RowerSessionFile.fdf"
-    Public Const FDF_HEART_RATEDATE_FILE As String = "HeartRateData.fdf"
+    Public Const FDF_HEART_RATE_DATA_FILE As String = "HeartRateData.fdf"
 End Module

@@ -150,7 +150,7 @@ Partial Public Class SessionData
 
         ' if HeartRateData.cbx does not exist, try the fdf version instead
         If Not File.Exists(fileName) Then
-            fileName = dir & "\" & FDF_HEART_RATEDATE_FILE
+            fileName = dir & "\" & FDF_HEART_RATE_DATA_FILE
         End If
 
         ' open input file and check for open errors
