@@ -14,7 +14,7 @@ Public Class SettingsDlg
     End Sub
 
     Private Sub SettingsDlg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        VersionLabel.Text = "Version 1.3.1"
+        VersionLabel.Text = "Version " & SW_VERSION
         ' A stored value outside -1 to 2 throws here.
         DefaultView.SelectedIndex = My.Settings.DefaultView
     End Sub

@@ -104,9 +104,9 @@ Public Class ViewerMainWindow
         Dim sessionFolder As String
 
         'If desired directory is not present we are creating it here
-        If Directory.Exists(GetEnvironmentVariable("USERPROFILE") & "\LanvaroSavedSessions") = False Then
+        If Directory.Exists(GetEnvironmentVariable("USERPROFILE") & SESSION_FOLDER) = False Then
             Try
-                Directory.CreateDirectory(GetEnvironmentVariable("USERPROFILE") & "\LanvaroSavedSessions")
+                Directory.CreateDirectory(GetEnvironmentVariable("USERPROFILE") & SESSION_FOLDER)
             Catch excpt As Exception
                 MessageBox.Show("Cannot Create Session Data Folder", "Session Folder Error", MessageBoxButtons.OK)
                 Exit Sub
@@ -114,7 +114,7 @@ Public Class ViewerMainWindow
         End If
 
         ' Read List Of Data Folders
-        DataFolders = Directory.GetDirectories(GetEnvironmentVariable("USERPROFILE") & "\LanvaroSavedSessions")
+        DataFolders = Directory.GetDirectories(GetEnvironmentVariable("USERPROFILE") & SESSION_FOLDER)
 
         '*** Read & Total Sessions
         ' Manage New Sessions vs Restoring Backup
