@@ -5,7 +5,6 @@ Partial Public Class SessionData
     ''' One reader is shared by every read method, so only one file may be open at a time.
     ''' </summary>
     Private fileReader As StreamReader
-    Private strLine As String
 
     ' Session Summary Data
     Public SessionDate As Date          ' Date of Rowing State

@@ -60,10 +60,6 @@ Public Class ViewerMainWindow
 
     '*** Load Sessions (Initial Set, Called After Sessions Saved)
     Private Sub LoadSessions()
-        Dim columnwidth As Integer
-
-        ' Get Width Of Column
-        columnwidth = Me.SessionList.Width
         '*** Read Saved Session Folders, Display Data
         Call ReadSessionFileList(False)
 
@@ -180,8 +176,6 @@ Public Class ViewerMainWindow
 
     '*** Update Chart Graph Using Stroke & HR Data
     Private Sub UpdateGraph()
-        Dim aSpeed As Double = 0
-        Dim aHR As Double = 0
         Dim XCount As Integer = 1
         Dim sLabel As String
         Dim tLabel As Double = 0
@@ -223,8 +217,8 @@ Public Class ViewerMainWindow
                     sLabel = String.Format("{0}:{1:00}", Int(labelTime / 60), Int(labelTime Mod 60))
                 End If
                 'Actual command For setting the time Axis
-                SessionChart.ChartAreas(0).AxisX.CustomLabels.Add(CDbl(labelTime - (LabelTickInterval / 2)), _
-                                                                CDbl(labelTime + (LabelTickInterval / 2)), sLabel,
+                SessionChart.ChartAreas(0).AxisX.CustomLabels.Add(labelTime - (LabelTickInterval / 2), _
+                                                                labelTime + (LabelTickInterval / 2), sLabel,
                                                                 0, DataVisualization.Charting.LabelMarkStyle.None)
                 'Calc the actual displayed time to be displayed on the time Axis
                 labelTime = labelTime + LabelTickInterval
@@ -289,8 +283,7 @@ Public Class ViewerMainWindow
         '*** Load Speed & HR Data From Data Files
         If (oSessionData.StrokeData.Count > 1) Then
             For Each tStroke As StrokeInstance In oSessionData.StrokeData
-                aSpeed = tStroke.Speed   ' For XAxis Filling Routines (Rowing Patterns)
-                SessionChart.Series("500m Time").Points.AddXY(tStroke.Time, aSpeed)
+                SessionChart.Series("500m Time").Points.AddXY(tStroke.Time, tStroke.Speed)
                 SessionChart.Series("Power").Points.AddXY(XCount, tStroke.Power)
                 SessionChart.Series("SPM").Points.AddXY(XCount, tStroke.SPM)
                 XCount += 1
@@ -300,7 +293,6 @@ Public Class ViewerMainWindow
         If (oSessionData.HRData.Count > 1) Then
             For Each tHRStat As HRInstance In oSessionData.HRData
                 SessionChart.Series("Heart Rate").Points.AddXY(tHRStat.Time, tHRStat.HR)
-                aHR += 1
             Next
         End If
       
