@@ -23,7 +23,7 @@ Partial Class SettingsDlg
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SettingsDlg))
-        Me.versionText = New System.Windows.Forms.Label()
+        Me.ProgramNameLabel = New System.Windows.Forms.Label()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Cancel_Button = New System.Windows.Forms.Button()
@@ -37,14 +37,14 @@ Partial Class SettingsDlg
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'versionText
+        'ProgramNameLabel
         '
-        Me.versionText.Location = New System.Drawing.Point(63, 52)
-        Me.versionText.Name = "versionText"
-        Me.versionText.Size = New System.Drawing.Size(196, 14)
-        Me.versionText.TabIndex = 9
-        Me.versionText.Text = "Fluid Coach Session Viewer"
-        Me.versionText.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ProgramNameLabel.Location = New System.Drawing.Point(63, 52)
+        Me.ProgramNameLabel.Name = "ProgramNameLabel"
+        Me.ProgramNameLabel.Size = New System.Drawing.Size(196, 14)
+        Me.ProgramNameLabel.TabIndex = 9
+        Me.ProgramNameLabel.Text = "Fluid Coach Session Viewer"
+        Me.ProgramNameLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TableLayoutPanel1
         '
@@ -137,7 +137,7 @@ Partial Class SettingsDlg
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(323, 236)
         Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.versionText)
+        Me.Controls.Add(Me.ProgramNameLabel)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Controls.Add(Me.VersionLabel)
         Me.Controls.Add(Me.PictureBox1)
@@ -156,7 +156,7 @@ Partial Class SettingsDlg
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents versionText As System.Windows.Forms.Label
+    Friend WithEvents ProgramNameLabel As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
